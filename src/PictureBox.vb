@@ -6,7 +6,7 @@ Namespace Dino.Samples
     Public Class PictureBox
         Inherits System.Windows.Forms.PictureBox
 
-        Private ReadOnly _tip As New ToolTip()
+        Private ReadOnly _tip As New ToolTip() With {.ShowAlways = True}
         Private _current As HotSpotElement
 
         Public ReadOnly Property HotSpots As New List(Of HotSpotElement)
@@ -26,6 +26,7 @@ Namespace Dino.Samples
             Dim spot As HotSpotElement = HotSpotAt(e.Location)
             If spot IsNot _current Then
                 _current = spot
+                _tip.Hide(Me)
                 If spot IsNot Nothing Then _tip.ToolTipTitle = TooltipTitle & " " & spot.Title
                 _tip.SetToolTip(Me, If(spot Is Nothing, Nothing, spot.Description))
             End If
