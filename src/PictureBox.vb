@@ -28,7 +28,7 @@ Namespace Dino.Samples
                 _current = spot
                 _tip.Hide(Me)
                 If spot IsNot Nothing Then _tip.ToolTipTitle = TooltipTitle & " " & spot.Title
-                _tip.SetToolTip(Me, If(spot Is Nothing, Nothing, spot.Description))
+                _tip.SetToolTip(Me, spot?.Description)
             End If
             If EnableTipsOnMouseMove AndAlso spot IsNot Nothing Then _tip.Show(spot.Description, Me, e.X + 16, e.Y + 16)
         End Sub
